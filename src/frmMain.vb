@@ -17,7 +17,7 @@ Public Class frmMain
         Catch ex As Exception
 
             ' Other failures are ignored and loading continues.
-            If ex.ToString.Contains("denied") Then
+            If TypeOf ex Is UnauthorizedAccessException Then
                 MsgBox("Please run application in administrator mode, thank you!")
                 Application.Exit()
             End If
