@@ -32,7 +32,7 @@ Partial Class frmAbout
         Me.linkIG = New System.Windows.Forms.LinkLabel()
         Me.linkTwitter = New System.Windows.Forms.LinkLabel()
         Me.linkFB = New System.Windows.Forms.LinkLabel()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.btnClose = New System.Windows.Forms.Button()
         Me.gbAbout.SuspendLayout()
         Me.gbDisclaimer.SuspendLayout()
         Me.gbGoodStuff.SuspendLayout()
@@ -143,14 +143,14 @@ Partial Class frmAbout
         Me.linkFB.TabStop = True
         Me.linkFB.Text = "https://fb.com/sample.author"
         '
-        'Button1
+        'btnClose
         '
-        Me.Button1.Location = New System.Drawing.Point(12, 287)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(260, 23)
-        Me.Button1.TabIndex = 3
-        Me.Button1.Text = "Close"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btnClose.Location = New System.Drawing.Point(12, 287)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(260, 23)
+        Me.btnClose.TabIndex = 3
+        Me.btnClose.Text = "Close"
+        Me.btnClose.UseVisualStyleBackColor = True
         '
         'frmAbout
         '
@@ -159,7 +159,7 @@ Partial Class frmAbout
         Me.BackColor = System.Drawing.Color.White
         Me.ClientSize = New System.Drawing.Size(284, 322)
         Me.ControlBox = False
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.btnClose)
         Me.Controls.Add(Me.gbGoodStuff)
         Me.Controls.Add(Me.gbDisclaimer)
         Me.Controls.Add(Me.gbAbout)
@@ -189,5 +189,5 @@ Partial Class frmAbout
     Friend WithEvents linkIG As LinkLabel
     Friend WithEvents linkTwitter As LinkLabel
     Friend WithEvents linkPelmeTor As LinkLabel
-    Friend WithEvents Button1 As Button
+    Friend WithEvents btnClose As Button
 End Class

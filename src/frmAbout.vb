@@ -21,7 +21,7 @@ Public Class frmAbout
     ''' <summary>
     ''' The control box is hidden, so this button is the visible way to close the form.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
         Me.Close()
     End Sub
 End Class

@@ -34,7 +34,7 @@ Public Class AboutTests
                 Assert.Equal(resources.GetString("tbDisclaimer.Text"), Find(Of TextBox)(about, "tbDisclaimer").Text)
                 Dim links = Find(Of GroupBox)(about, "gbGoodStuff").Controls.OfType(Of LinkLabel)()
                 Assert.Equal(4, links.Count(Function(link) link.Visible AndAlso link.Text.StartsWith("https://")))
-                Find(Of Button)(about, "Button1").PerformClick()
+                Find(Of Button)(about, "btnClose").PerformClick()
                 Assert.True(about.IsDisposed)
                 Assert.True(ShowAbout(main).Visible)
             End Sub)
