@@ -5,19 +5,19 @@ Public Class frmStatus
     ''' skips it.
     ''' </summary>
     Dim thisMinerLocation As String
-    Dim thisMinerShortcut1 As String
-    Dim thisMinerShortcut2 As String
+    Dim thisMinerStartupShortcut As String
+    Dim thisMinerDesktopShortcut As String
 
     Private Sub frmStatus_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Dim defaultLocation As String = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\ShortestMiner"
         Dim backupLocation As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\ShortestMinet"
 
-        Dim defaultShortcut1 As String = Environment.GetFolderPath(Environment.SpecialFolder.Startup) & "\Shorte.st Miner.lnk"
-        Dim defaultShortcut2 As String = Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\Shorte.st Miner.lnk"
+        Dim defaultStartupShortcut As String = Environment.GetFolderPath(Environment.SpecialFolder.Startup) & "\Shorte.st Miner.lnk"
+        Dim defaultDesktopShortcut As String = Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\Shorte.st Miner.lnk"
 
-        Dim miner1exists As String = IO.File.Exists(defaultShortcut1)
-        Dim miner2exists As String = IO.File.Exists(defaultShortcut2)
+        Dim startupShortcutExists As Boolean = IO.File.Exists(defaultStartupShortcut)
+        Dim desktopShortcutExists As Boolean = IO.File.Exists(defaultDesktopShortcut)
 
         ' The first folder takes precedence. The second is used only when the first is absent.
         If IO.Directory.Exists(defaultLocation) Then
@@ -33,19 +33,19 @@ Public Class frmStatus
             lblMinerLocationStatus.ForeColor = Color.Red
         End If
 
-        If CBool(miner1exists) = True Then
+        If startupShortcutExists Then
             lblMinerStartupShortcutStatus.Text = "TRUE"
             lblMinerStartupShortcutStatus.ForeColor = Color.Green
-            thisMinerShortcut1 = defaultShortcut1
+            thisMinerStartupShortcut = defaultStartupShortcut
         Else
             lblMinerStartupShortcutStatus.Text = "NOT FOUND"
             lblMinerStartupShortcutStatus.ForeColor = Color.Red
         End If
 
-        If CBool(miner2exists) = True Then
+        If desktopShortcutExists Then
             lblMinerDesktopShortcutStatus.Text = "TRUE"
             lblMinerDesktopShortcutStatus.ForeColor = Color.Green
-            thisMinerShortcut2 = defaultShortcut2
+            thisMinerDesktopShortcut = defaultDesktopShortcut
         Else
             lblMinerDesktopShortcutStatus.Text = "NOT FOUND"
             lblMinerDesktopShortcutStatus.ForeColor = Color.Red
@@ -79,11 +79,11 @@ Public Class frmStatus
                     ' True removes the folder with all its contents.
                     IO.Directory.Delete(thisMinerLocation, True)
                 End If
-                If Not String.IsNullOrEmpty(thisMinerShortcut1) Then
-                    IO.File.Delete(thisMinerShortcut1)
+                If Not String.IsNullOrEmpty(thisMinerStartupShortcut) Then
+                    IO.File.Delete(thisMinerStartupShortcut)
                 End If
-                If Not String.IsNullOrEmpty(thisMinerShortcut2) Then
-                    IO.File.Delete(thisMinerShortcut2)
+                If Not String.IsNullOrEmpty(thisMinerDesktopShortcut) Then
+                    IO.File.Delete(thisMinerDesktopShortcut)
                 End If
 
                 If Me.cbVisitSite.Checked = True Then
